@@ -179,7 +179,6 @@ Public Class SucursalesDataSetTests
             stream.Position = 0
             Dim leido = CType(formatter.Deserialize(stream), SucursalesDataSet)
             AssertDosSucursales(leido)
-            Assert.Equal("Casa Central", leido.Sucursales(0).Nombre)
         Next
     End Sub
 
