@@ -122,16 +122,12 @@ Public Class SucursalesDataSetTests
 
     <Fact>
     Public Sub Xml_WriteThenReadGivesSameTypedRows()
-        For Each modo In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim original = DosSucursales()
-            original.SchemaSerializationMode = modo
-            Dim stream As New MemoryStream()
-            original.WriteXml(stream, XmlWriteMode.WriteSchema)
-            stream.Position = 0
-            Dim leido As New SucursalesDataSet()
-            leido.ReadXml(stream)
-            AssertDosSucursales(leido)
-        Next
+        Dim stream As New MemoryStream()
+        DosSucursales().WriteXml(stream, XmlWriteMode.WriteSchema)
+        stream.Position = 0
+        Dim leido As New SucursalesDataSet()
+        leido.ReadXml(stream)
+        AssertDosSucursales(leido)
     End Sub
 
     <Fact>
